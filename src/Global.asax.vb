@@ -28,7 +28,7 @@ Public Class global_asax
     ''' </summary>
     Sub Session_End(ByVal sender As Object, ByVal e As EventArgs)
         ' Records the session-closing event for the user who was logged in.
-        Dim ElementosBs As Data.DataSet = Class_Sesion.LlenarElementos(CStr(Session("UserLoggedIn")), "Evvato", "Gestion", "Inactividad Por 3 Minutos", CStr(5), "", "", "Cierre De Sesion")
+        Dim ElementosBs As Data.DataSet = Class_Sesion.LlenarElementos(CStr(Session("UserLoggedIn")), "Evvato", "Gestion", "Inactividad Por 3 Minutos", "5", "", "", "Cierre De Sesion")
         ' Se desencadena cuando finaliza la sesión
     End Sub
 
